@@ -41,9 +41,10 @@ Module PrintPO
         For Each item As DataRow In po.Tables("Item").Rows
             Dim qty As Decimal = XmlConvert.ToDecimal(item("Qty").ToString)
             Dim rate As Decimal = XmlConvert.ToDecimal(item("Rate").ToString)
-            items.Rows.Add(items.Rows.Count + 1, item("ItemName"), qty, item("UOM"), rate, qty * rate)
+            Dim amount As Decimal = qty * rate
+            items.Rows.Add(items.Rows.Count + 1, item("ItemName"), qty, item("UOM"), rate, amount)
             totQty += qty
-            totAmount += qty * rate
+            totAmount += amount
         Next
         report.DetailReport.DataSource = items
         report.XrSno.DataBindings.Add("Text", items, "Sno")

@@ -41,7 +41,7 @@ Module PrintPO
         For Each item As DataRow In po.Tables("Item").Rows
             Dim qty As Decimal = XmlConvert.ToDecimal(item("Qty").ToString)
             Dim rate As Decimal = XmlConvert.ToDecimal(item("Rate").ToString)
-            Dim amount As Decimal = qty * rate
+            Dim amount As Decimal = Math.Round(qty * rate, 2, MidpointRounding.AwayFromZero)
             items.Rows.Add(items.Rows.Count + 1, item("ItemName"), qty, item("UOM"), rate, amount)
             totQty += qty
             totAmount += amount

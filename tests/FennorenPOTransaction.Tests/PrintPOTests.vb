@@ -6,7 +6,9 @@ Public Class PrintPOTests
         "<Narration>Navy</Narration></PO>" & _
         "<Item><ItemName>Button</ItemName><Qty>100</Qty><UOM>Nos</UOM><Rate>1.25</Rate></Item>" & _
         "<Item><ItemName>Zip</ItemName><Qty>2.5</Qty><UOM>Kgs</UOM><Rate>400</Rate></Item>" & _
-        "<Item><ItemName>Label</ItemName><Qty>10</Qty><UOM>Nos</UOM><Rate>0.05</Rate></Item></PurchaseOrder>"
+        "<Item><ItemName>Label</ItemName><Qty>10</Qty><UOM>Nos</UOM><Rate>0.05</Rate></Item>" & _
+        "<Item><ItemName>Thread</ItemName><Qty>2.5</Qty><UOM>Kgs</UOM><Rate>10.25</Rate></Item>" & _
+        "<Item><ItemName>Hook</ItemName><Qty>15</Qty><UOM>Nos</UOM><Rate>0.085</Rate></Item></PurchaseOrder>"
 
     <Fact()> _
     Public Sub FillReport_PutsThePoIntoTheReport()
@@ -26,13 +28,14 @@ Public Class PrintPOTests
         Assert.Equal("Navy", report.XrRemarks.Text)
 
         Dim items As DataTable = report.DetailReport.DataSource
-        Assert.Equal(3, items.Rows.Count)
+        Assert.Equal(5, items.Rows.Count)
         Dim sno = report.XrSno.DataBindings(0), amount = report.XrAmount.DataBindings(0)
-        Assert.Equal({"1", "2", "3"}, From r As DataRow In items.Rows Select String.Format(sno.FormatString, r(sno.DataMember)))
-        Assert.Equal({"125.00", "1000.00", "0.50"}, From r As DataRow In items.Rows Select String.Format(amount.FormatString, r(amount.DataMember)))
-        Assert.Equal("112.5", report.XrTotQty.Text)
-        Assert.Equal("1125.50", report.XrTotAmount.Text)
-        Assert.Equal("Rupees One Thousand One Hundred Twenty Five and Paise Fifty Only", report.XrAmountInWords.Text)
+        Assert.Equal({"1", "2", "3", "4", "5"}, From r As DataRow In items.Rows Select String.Format(sno.FormatString, r(sno.DataMember)))
+        Assert.Equal({"125.00", "1000.00", "0.50", "25.63", "1.28"}, From r As DataRow In items.Rows Select String.Format(amount.FormatString, r(amount.DataMember)))
+        ' The total is the sum of the line amounts as printed, each in paise.
+        Assert.Equal("130.0", report.XrTotQty.Text)
+        Assert.Equal("1152.41", report.XrTotAmount.Text)
+        Assert.Equal("Rupees One Thousand One Hundred Fifty Two and Paise Forty One Only", report.XrAmountInWords.Text)
     End Sub
 
     <Theory()> _

@@ -51,7 +51,7 @@ Module PrintPO
         report.XrItemName.DataBindings.Add("Text", items, "ItemName")
         report.XrQty.DataBindings.Add("Text", items, "Qty")
         report.XrUom.DataBindings.Add("Text", items, "UOM")
-        report.XrRate.DataBindings.Add("Text", items, "Rate", "{0:0.00}")
+        report.XrRate.DataBindings.Add("Text", items, "Rate", "{0:0.00##}")
         report.XrAmount.DataBindings.Add("Text", items, "Amount", "{0:0.00}")
 
         report.XrTotQty.Text = totQty.ToString

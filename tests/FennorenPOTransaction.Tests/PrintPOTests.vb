@@ -29,8 +29,9 @@ Public Class PrintPOTests
 
         Dim items As DataTable = report.DetailReport.DataSource
         Assert.Equal(5, items.Rows.Count)
-        Dim sno = report.XrSno.DataBindings(0), amount = report.XrAmount.DataBindings(0)
+        Dim sno = report.XrSno.DataBindings(0), rate = report.XrRate.DataBindings(0), amount = report.XrAmount.DataBindings(0)
         Assert.Equal({"1", "2", "3", "4", "5"}, From r As DataRow In items.Rows Select String.Format(sno.FormatString, r(sno.DataMember)))
+        Assert.Equal({"1.25", "400.00", "0.05", "10.25", "0.085"}, From r As DataRow In items.Rows Select String.Format(rate.FormatString, r(rate.DataMember)))
         Assert.Equal({"125.00", "1000.00", "0.50", "25.63", "1.28"}, From r As DataRow In items.Rows Select String.Format(amount.FormatString, r(amount.DataMember)))
         ' The total is the sum of the line amounts as printed, each in paise.
         Assert.Equal("130.0", report.XrTotQty.Text)
